@@ -11,13 +11,13 @@ Public Class Form1Tests
         Return form
     End Function
 
-    Private Shared Function List(ByVal form As Form1, ByVal number As Integer) As ComboBox
+    Private Shared Function Combo(ByVal form As Form1, ByVal number As Integer) As ComboBox
         Return CType(form.Controls("ComboBox" & number), ComboBox)
     End Function
 
     ''' <summary>Picks an item of a list and returns what TextBox1 shows then.</summary>
     Private Shared Function Pick(ByVal form As Form1, ByVal number As Integer, ByVal index As Integer) As String
-        List(form, number).SelectedIndex = index
+        Combo(form, number).SelectedIndex = index
         Return form.Controls("TextBox1").Text
     End Function
 
@@ -27,9 +27,9 @@ Public Class Form1Tests
             Assert.Equal("Errorer 1.2", form.Text)
             Assert.Equal("О программе", form.Menu.MenuItems(0).Text)
             Assert.Equal("Выход", form.Menu.MenuItems(1).Text)
-            Assert.Equal(49, List(form, 1).Items.Count)
-            Assert.Equal(12, List(form, 2).Items.Count)
-            Assert.Equal(154, List(form, 3).Items.Count)
+            Assert.Equal(49, Combo(form, 1).Items.Count)
+            Assert.Equal(12, Combo(form, 2).Items.Count)
+            Assert.Equal(154, Combo(form, 3).Items.Count)
             For Each control As Control In form.Controls
                 Assert.True(control.Visible AndAlso control.Enabled, control.Name)
                 Assert.True(form.ClientRectangle.Contains(control.Bounds), control.Name & " is cut off")
@@ -93,9 +93,9 @@ Public Class Form1Tests
     Public Sub EveryItemOfEveryListIsALabelOfItsHandler()
         Using form As Form1 = Open()
             For number As Integer = 1 To 3
-                For index As Integer = 0 To List(form, number).Items.Count - 1
+                For index As Integer = 0 To Combo(form, number).Items.Count - 1
                     form.Controls("TextBox1").Text = ""
-                    Assert.True(Pick(form, number, index) <> "", List(form, number).Items(index).ToString())
+                    Assert.True(Pick(form, number, index) <> "", Combo(form, number).Items(index).ToString())
                 Next
             Next
         End Using
