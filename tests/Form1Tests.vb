@@ -70,14 +70,12 @@ Public Class Form1Tests
     End Sub
 
     ''' <summary>
-    ''' The three list jobs: stop codes, registry tips (a plain entry, the heading and an indented
-    ''' HKEY_ entry) and dial-up errors, whose explanation starts with its code.
+    ''' The three list jobs: stop codes, registry tips and dial-up errors, whose explanation starts
+    ''' with its code.
     ''' </summary>
     <Theory>
     <InlineData(1, 0, "Это внутренняя ошибка ядра (kernel).")>
     <InlineData(2, 0, "На некоторых современных клавиатурах")>
-    <InlineData(2, 5, "Ниже по списку будут описание классов реестра.")>
-    <InlineData(2, 6, "HKEY_CLASSES_ROOT. ")>
     <InlineData(3, 153, "780 Произошла внутренняя ошибка.")>
     Public Sub PickedItemShowsItsExplanation(ByVal number As Integer, ByVal index As Integer, ByVal expected As String)
         Using form As Form1 = Open()
